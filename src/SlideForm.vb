@@ -56,6 +56,7 @@ Public Class SlideForm
         End If
     End Sub
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 
@@ -132,6 +133,7 @@ Public Class SlideForm
         If Me.Focused Or pbSlide.Focused Then
             'Escape
             If GetAsyncKeyState(Keys.Escape) Then
+                Me.Close()
                 Me.Dispose()
                 'Left arrow
             ElseIf GetAsyncKeyState(37) Then
