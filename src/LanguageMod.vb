@@ -40,7 +40,7 @@ Module LanguageMod
         MainForm.tabCtrl.TabPages(1).Text = "Configuración"
         MainForm.btnAdd.Text = "Añadir"
         MainForm.FilesToolStripMenuItem.Text = "Archivos"
-        MainForm.FolderToolStripMenuItem.Text = "Archivos"
+        MainForm.FolderToolStripMenuItem.Text = "Carpeta"
         MainForm.btnStartSlide.Text = "Iniciar presentación"
         MainForm.groupLanguage.Text = "Idioma"
         MainForm.lblChoose.Text = "Elegir:"

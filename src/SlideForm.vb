@@ -49,8 +49,8 @@ Public Class SlideForm
         SetLanguage(langId)
     End Sub
     Public Sub CheckAndStart()
-        ' With maxIndex of 0 or 1, no picture is loaded and tmrChange stays stopped.
-        If maxIndex > 1 Then
+        ' With maxIndex 0 (a single photo), no picture is loaded and tmrChange stays stopped.
+        If maxIndex > 0 Then
             pbSlide.ImageLocation = MainForm.lstPhotos.Items.Item(curIndex).ToString
             tmrChange.Start()
         End If
