@@ -84,7 +84,8 @@ Module Ui
 
     ''' <summary>
     ''' Clicks btnStartSlide with the given photos in the list and runs check on the modal form it
-    ''' opens (the slideshow or the message box), then closes it as the slideshow's Exit does. Returns it, or Nothing.
+    ''' opens (the slideshow or the message box), then closes it as the slideshow's Exit does.
+    ''' Returns that form, or Nothing.
     ''' </summary>
     Public Function StartSlideshow(photoPaths As String(), Optional check As Action(Of Form) = Nothing) As Form
         Dim main As MainForm = App.Forms.MainForm
