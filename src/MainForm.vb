@@ -82,17 +82,24 @@ Public Class MainForm
 #Region "Photos Tab"
 
     Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
-        Dim dir As New System.IO.DirectoryInfo("C:\Users\Solranix\Pictures")
+        Dim dir As New System.IO.DirectoryInfo(My.Computer.FileSystem.SpecialDirectories.MyPictures)
 
-        For Each clip As System.IO.FileInfo In dir.GetFiles()
-            lstPhotos.Items.Add(clip.FullName)
-        Next
+        If dir.Exists Then
+            For Each clip As System.IO.FileInfo In dir.GetFiles()
+                lstPhotos.Items.Add(clip.FullName)
+            Next
+        End If
 
-        Dim SlideFormMe As New SlideForm(pbColor.BackColor, lblFont.Font,
-                                       pbStatusColor.BackColor, SMode, CInt(numFast.Value), CInt(NumMedium.Value), CInt(NumSlow.Value), CShort(cbLanguages.SelectedIndex))
+        ' Like btnStartSlide, this needs at least two photos.
+        If lstPhotos.Items.Count > 1 Then
+            Dim SlideFormMe As New SlideForm(pbColor.BackColor, lblFont.Font,
+                                           pbStatusColor.BackColor, SMode, CInt(numFast.Value), CInt(NumMedium.Value), CInt(NumSlow.Value), CShort(cbLanguages.SelectedIndex))
 
-        SlideFormMe.maxIndex = lstPhotos.Items.Count - 1
-        SlideFormMe.ShowDialog()
+            SlideFormMe.maxIndex = lstPhotos.Items.Count - 1
+            SlideFormMe.ShowDialog()
+        Else
+            MsgBox(MsgStrings(messageType.Eror))
+        End If
     End Sub
 
     Private Sub FilesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FilesToolStripMenuItem.Click

@@ -42,6 +42,12 @@ Public Class MainFormTests
                    Dim opened As Form = Ui.StartSlideshow(Ui.Photos(1))
                    Assert.NotNull(opened)
                    Assert.IsNotType(Of SlideForm)(opened)
+                   ' The hidden Auto button first adds the files of the user's pictures folder, if any.
+                   Dim pictures As String = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures)
+                   Dim count As Integer = 1 + If(IO.Directory.Exists(pictures), IO.Directory.GetFiles(pictures).Length, 0)
+                   opened = Ui.StartSlideshow(Ui.Photos(1), button:=main.ToolStripButton1)
+                   Assert.Equal(count, main.lstPhotos.Items.Count)
+                   Assert.Equal(count > 1, TypeOf opened Is SlideForm)
                    Assert.Equal("In order to start a slideshow you need more than 1 photo!", main.MsgStrings(MainForm.messageType.Eror))
                    main.cbLanguages.SelectedIndex = 1
                    Assert.Equal("Para iniciar una presentación de diapositivas se necesita más de 1 foto!", main.MsgStrings(MainForm.messageType.Eror))

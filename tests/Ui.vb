@@ -83,11 +83,11 @@ Module Ui
     End Function
 
     ''' <summary>
-    ''' Clicks btnStartSlide with the given photos in the list and runs check on the modal form it
-    ''' opens (the slideshow or the message box), then closes it as the slideshow's Exit does.
-    ''' Returns that form, or Nothing.
+    ''' Clicks btnStartSlide (or the given button) with the given photos in the list and runs check
+    ''' on the modal form it opens (the slideshow or the message box), then closes it as the
+    ''' slideshow's Exit does. Returns that form, or Nothing.
     ''' </summary>
-    Public Function StartSlideshow(photoPaths As String(), Optional check As Action(Of Form) = Nothing) As Form
+    Public Function StartSlideshow(photoPaths As String(), Optional check As Action(Of Form) = Nothing, Optional button As ToolStripItem = Nothing) As Form
         Dim main As MainForm = App.Forms.MainForm
         main.lstPhotos.Items.Clear()
         main.lstPhotos.Items.AddRange(photoPaths)
@@ -110,7 +110,7 @@ Module Ui
                                       End If
                                   End Sub
             hook.Start()
-            main.btnStartSlide.PerformClick()
+            Call If(button, main.btnStartSlide).PerformClick()
         End Using
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
         Return opened
