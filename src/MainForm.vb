@@ -40,9 +40,12 @@ Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Persists any setting changed since the last explicit Save.
+    ''' Persists any setting changed since the last explicit Save. The colours are set first, since
+    ''' a colour still at its default is saved as an empty value, which reads back as Color.Empty.
     ''' </summary>
     Private Sub MainForm_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        My.Settings.SlideBackColor = pbColor.BackColor
+        My.Settings.SlideStatusColor = pbStatusColor.BackColor
         My.Settings.Save()
     End Sub
 

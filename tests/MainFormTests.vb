@@ -152,6 +152,9 @@ Public Class MainFormTests
                    App.Forms.MainForm.Show()
                    Assert.Equal(9D, App.Forms.MainForm.NumSlow.Value)
                    Assert.Equal(7D, App.Forms.MainForm.NumMedium.Value)
+                   ' Colours left at their defaults come back as those defaults.
+                   Assert.Equal(Color.Black.ToArgb(), App.Forms.MainForm.pbColor.BackColor.ToArgb())
+                   Assert.Equal(Color.White.ToArgb(), App.Forms.MainForm.pbStatusColor.BackColor.ToArgb())
                End Sub)
     End Sub
 End Class

@@ -57,9 +57,18 @@ Module Ui
         Loop
     End Sub
 
-    ''' <summary>Default settings and a new main window, shown as the program starts it.</summary>
+    ''' <summary>
+    ''' No saved settings and a new main window, shown as the program starts it the first time.
+    ''' </summary>
     Public Function Fresh() As MainForm
-        App.Settings.Reset()
+        ' Mono saves user.config in LocalApplicationData/<company>/<entry assembly>_StrongName_<hash>.
+        Dim data As String = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
+        For Each company As String In If(Directory.Exists(data), Directory.GetDirectories(data), {})
+            For Each saved As String In Directory.GetDirectories(company, "PhotoSlideshow.Tests_*")
+                Directory.Delete(saved, True)
+            Next
+        Next
+        App.Settings.Reload()
         App.Forms.MainForm = Nothing
         App.Forms.MainForm.Show()
         Pump(50)
