@@ -34,7 +34,7 @@ Public Class MainForm
         pbStatusColor.BackColor = My.Settings.SlideStatusColor
         ' NumericUpDown.Value throws ArgumentOutOfRangeException if the stored value is outside
         ' Minimum 1 to Maximum 100.
-        numFast.Value = Val(My.Settings.MainFast)
+        numFast.Value = My.Settings.MainFast
         NumMedium.Value = My.Settings.MainMedium
         NumSlow.Value = My.Settings.MainSlow
     End Sub
@@ -65,7 +65,7 @@ Public Class MainForm
         ' A stored value matching no case leaves every radio button unchecked and SMode at its
         ' default, Normal.
         Select Case My.Settings.SlideSizeMode
-            Case CInt(SizeMode.Normal)
+            Case SizeMode.Normal
                 radNormal.Checked = True
                 SMode = SizeMode.Normal
             Case 1
@@ -74,7 +74,7 @@ Public Class MainForm
             Case 2
                 radZoom.Checked = True
                 SMode = SizeMode.Zoom
-            Case CInt(SizeMode.Manual)
+            Case SizeMode.Manual
                 radManual.Checked = True
                 SMode = SizeMode.Manual
         End Select
@@ -135,9 +135,7 @@ Public Class MainForm
     End Sub
 
     Private Sub lstPhotos_SelectedValueChanged(sender As Object, e As EventArgs) Handles lstPhotos.SelectedValueChanged
-        Dim st As String = lstPhotos.SelectedItem.ToString
-
-        pbMain.ImageLocation = st
+        pbMain.ImageLocation = lstPhotos.SelectedItem.ToString
     End Sub
 
     Private Sub btnStartSlide_Click(sender As Object, e As EventArgs) Handles btnStartSlide.Click
@@ -168,9 +166,9 @@ Public Class MainForm
         If msgType = messageType.Eror Then
             If cbLanguages.SelectedIndex = 0 Then
                 str = "In order to start a slideshow you need more than 1 photo!"
-            ElseIf cbLanguages.SelectedIndex.ToString = 1 Then
+            ElseIf cbLanguages.SelectedIndex = 1 Then
                 str = "Para iniciar una presentación de diapositivas se necesita más de 1 foto!"
-            ElseIf cbLanguages.SelectedIndex.ToString = 2 Then
+            ElseIf cbLanguages.SelectedIndex = 2 Then
                 str = "Pentru a porni slideshow'ul aveti nevoie de mai mult de 1 poza!"
             End If
         End If
@@ -218,12 +216,12 @@ Public Class MainForm
                         Try
                             lblFont.Font = dialog.Font
                         Catch ex As Exception
-                            MsgBox(ex.Message.ToString)
+                            MsgBox(ex.Message)
                         End Try
                     End If
                     Exit Do
                 Catch ex As Exception
-                    MsgBox(ex.Message.ToString)
+                    MsgBox(ex.Message)
                 End Try
             End Using
         Loop
