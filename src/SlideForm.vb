@@ -221,12 +221,12 @@ Public Class SlideForm
     Public Sub WriteInfoMessage(type As WIMType)
         If type = WIMType.Interval Then
             ' Milliseconds are shown as seconds, so 3000 shows "3 sec".
-            Dim intervalSpeed As Double = Val(tmrChange.Interval) / 1000
+            Dim intervalSpeed As Double = tmrChange.Interval / 1000
             lblStatus.Text = "Interval: " & intervalSpeed & " sec"
         ElseIf type = WIMType.Index Then
             ' The index is shown 1-based. With curIndex 0 and maxIndex 4, the label reads "Photo:
             ' 1 / 5".
-            lblStatus.Text = RetriveMsgInfo(msgrType.Pics) & ": " & Val(curIndex + 1) & " / " & maxIndex + 1
+            lblStatus.Text = RetriveMsgInfo(msgrType.Pics) & ": " & curIndex + 1 & " / " & maxIndex + 1
         ElseIf type = WIMType.State Then
             If PlayState = PlayStateMode.Play Then
                 lblStatus.Text = "Status: " & RetriveMsgInfo(msgrType.Status)
@@ -350,50 +350,40 @@ Public Class SlideForm
     Private Sub ToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem3.Click
         If SMode = SizeMode.Manual Then
             ' The preset is a share of the screen size, not of the image's size.
-            Dim ReSized As Size = ResizeImage(New Size(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height), 0.25F)
-            pbSlide.Size = New Size(ReSized)
+            pbSlide.Size = ResizeImage(New Size(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height), 0.25F)
             pbSlide.Location = New Point(Me.Size.Width / 2 - pbSlide.Size.Width / 2, Me.Size.Height / 2 - pbSlide.Size.Height / 2)
         End If
     End Sub
 
     Private Sub ToolStripMenuItem4_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem4.Click
         If SMode = SizeMode.Manual Then
-            Dim ReSized As Size = ResizeImage(New Size(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height), 0.5F)
-            pbSlide.Size = New Size(ReSized)
+            pbSlide.Size = ResizeImage(New Size(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height), 0.5F)
             pbSlide.Location = New Point(Me.Size.Width / 2 - pbSlide.Size.Width / 2, Me.Size.Height / 2 - pbSlide.Size.Height / 2)
         End If
     End Sub
     Private Sub ToolStripMenuItem5_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem5.Click
         If SMode = SizeMode.Manual Then
-            Dim ReSized As Size = ResizeImage(New Size(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height), 0.75F)
-            pbSlide.Size = New Size(ReSized)
+            pbSlide.Size = ResizeImage(New Size(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height), 0.75F)
             pbSlide.Location = New Point(Me.Size.Width / 2 - pbSlide.Size.Width / 2, Me.Size.Height / 2 - pbSlide.Size.Height / 2)
         End If
     End Sub
     Private Sub ToolStripMenuItem6_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem6.Click
         If SMode = SizeMode.Manual Then
-            ' The string "1" is converted to Single 1.0.
-            Dim ReSized As Size = ResizeImage(New Size(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height), "1")
-            pbSlide.Size = New Size(ReSized)
+            pbSlide.Size = ResizeImage(New Size(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height), 1.0F)
             pbSlide.Location = New Point(Me.Size.Width / 2 - pbSlide.Size.Width / 2, Me.Size.Height / 2 - pbSlide.Size.Height / 2)
         End If
     End Sub
     Private Sub ToolStripMenuItem7_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem7.Click
         If SMode = SizeMode.Manual Then
-            Dim ReSized As Size = ResizeImage(New Size(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height), 1.25F)
-            pbSlide.Size = New Size(ReSized)
+            pbSlide.Size = ResizeImage(New Size(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height), 1.25F)
             pbSlide.Location = New Point(Me.Size.Width / 2 - pbSlide.Size.Width / 2, Me.Size.Height / 2 - pbSlide.Size.Height / 2)
         End If
     End Sub
 
     Public Shared Function ResizeImage(ByVal size As Size, ByVal procent As Single) As Size
-        Dim img = New Size
-        Dim w As Integer = size.Width
-        Dim h As Integer = size.Height
         ' Convert.ToInt32 rounds halves to even. With a 1366x768 screen at 0.25, the result is
         ' 342x192, because 341.5 rounds up to the even 342.
-        img = New Size(Convert.ToInt32(w * procent), Convert.ToInt32(h * procent))
-        Return img
+        Return New Size(Convert.ToInt32(size.Width * procent), Convert.ToInt32(size.Height * procent))
     End Function
     Public Sub SetLanguage(id As Short)
         ' For an id outside 0 to 2, the designer's English labels stay in place.
