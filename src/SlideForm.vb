@@ -136,23 +136,23 @@ Public Class SlideForm
                 Me.Close()
                 Me.Dispose()
                 'Left arrow
-            ElseIf GetAsyncKeyState(37) Then
+            ElseIf GetAsyncKeyState(Keys.Left) Then
                 'ChangePhotoIndex=False: vorige foto
                 ChangePhotoIndex(False)
                 'Right arrow
-            ElseIf GetAsyncKeyState(39) Then
+            ElseIf GetAsyncKeyState(Keys.Right) Then
                 'ChangePhotoIndex=True: volgende foto
                 ChangePhotoIndex(True)
                 'Arrow up
-            ElseIf GetAsyncKeyState(38) Then
+            ElseIf GetAsyncKeyState(Keys.Up) Then
                 'InToolStripMenuItem als pushbutton
                 InToolStripMenuItem.PerformClick()
                 'Arrow down
-            ElseIf GetAsyncKeyState(40) Then
+            ElseIf GetAsyncKeyState(Keys.Down) Then
                 'OutToolStripMenuItem als pushbutton
                 OutToolStripMenuItem.PerformClick()
                 'Minus
-            ElseIf GetAsyncKeyState(109) Then
+            ElseIf GetAsyncKeyState(Keys.Subtract) Then
                 'Speed1ToolStripMenuItem als pushbutton
                 If tmrChange.Interval > 1000 Then
                     ' This mirrors Speed1ToolStripMenuItem_Click, so keep the two in step.
@@ -160,12 +160,12 @@ Public Class SlideForm
                     WriteInfoMessage(WIMType.Interval)
                 End If
                 'Plus
-            ElseIf GetAsyncKeyState(107) Then
+            ElseIf GetAsyncKeyState(Keys.Add) Then
                 'Speed1ToolStripMenuItem1 als pushbutton
                 tmrChange.Interval += 1000
                 WriteInfoMessage(WIMType.Interval)
                 'Spacebar
-            ElseIf GetAsyncKeyState(32) Then
+            ElseIf GetAsyncKeyState(Keys.Space) Then
                 'PlayPauseToolStripMenuItem als pushbutton
                 PlayPauseToolStripMenuItem.PerformClick()
                 WriteInfoMessage(WIMType.State)
